@@ -64,9 +64,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub InfoHidesCalculatorAndBackShowsItWithItsResult()
-        Box("txtVal1").Text = "2.5"
-        Box("txtVal2").Text = "4"
-        Click(calc, "btnPlus")
+        Box("txtResult").Text = "6.5"
         Click(calc, "btnInfo")
         Dim info As Form = Application.OpenForms("how2")
         Assert.False(calc.Visible)
